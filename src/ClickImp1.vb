@@ -16,7 +16,7 @@ Public Class ClickImp1
 
         End If
         ' Checked only once per tick, so a win registers up to 200 ms late.
-        If Label2.Text = 200 Then
+        If Label2.Text >= 200 Then
             Timer1.Stop()
             MessageBox.Show("Hai Vinto! Verranno aggiunti 1000 Punti ai tuoi Punti!")
             Form1.TextBox1.Text = Val(Form1.TextBox1.Text) + 1000
