@@ -1,0 +1,3 @@
+Public Class Incubo
+
+End Class

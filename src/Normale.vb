@@ -1,0 +1,3 @@
+Public Class Normale
+
+End Class
