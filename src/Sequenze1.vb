@@ -26,16 +26,17 @@ Public Class Sequenze1
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Timer1.Start()
+        Button1.Enabled = False
     End Sub
 
     Private Sub Timer2_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer2.Tick
         ProgressBar1.Increment(-1)
 
         If ProgressBar1.Value = 0 Then
+            Timer2.Stop()
             MessageBox.Show("Mi spiace,hai Perso. Tornerai nella selezione dei Minigiochi")
             Facile.Show()
             Me.Close()
-            Timer2.Stop()
         End If
 
         ' Checked on every tick with exact, case-sensitive matching, so no submit step is needed.

@@ -59,10 +59,13 @@ Friend Module Driver
                End Sub
     End Function
 
-    ''' <summary>Lets the windows' timers tick until done, answering message boxes.</summary>
-    Sub WaitFor(ByVal done As Func(Of Boolean))
+    ''' <summary>Lets the windows' timers tick until done, answering message boxes, each after see looks at it.</summary>
+    Sub WaitFor(ByVal done As Func(Of Boolean), Optional ByVal see As Action(Of Form) = Nothing)
         Dim limit = Date.Now.AddSeconds(30)
-        Answering(AddressOf PressOK,
+        Answering(Sub(box)
+                      If see IsNot Nothing Then see(box)
+                      PressOK(box)
+                  End Sub,
                   Sub()
                       Do Until done()
                           Assert.True(Date.Now < limit, "timed out")

@@ -41,9 +41,10 @@ Public Class FacileTests
     End Sub
 
     <Theory>
-    <InlineData("baco", "175")>
-    <InlineData("bacon", "100")>
-    Public Sub Sequenze1AddsSeventyFivePointsOnlyForTheFiveWords(ByVal fifthWord As String, ByVal points As String)
+    <InlineData("baco", False, "175")>
+    <InlineData("bacon", False, "100")>
+    <InlineData("bacon", True, "100")>
+    Public Sub Sequenze1AddsSeventyFivePointsOnlyForTheFiveWords(ByVal fifthWord As String, ByVal pressStartAgain As Boolean, ByVal points As String)
         OnNewThread(
             Sub(forms)
                 OpenGame(forms, Function(f) f.Button2)
@@ -57,8 +58,11 @@ Public Class FacileTests
                 game.TextBox3.Text = "banana"
                 game.TextBox4.Text = "computer"
                 game.TextBox5.Text = fifthWord
+                If pressStartAgain Then game.Button1.PerformClick()
                 game.ProgressBar1.Value = 3
-                WaitFor(Function() game.IsDisposed)
+                Dim tickingUnderBox = False
+                WaitFor(Function() game.IsDisposed, Sub(box) tickingUnderBox = tickingUnderBox Or game.Timer2.Enabled)
+                Assert.False(tickingUnderBox)
                 Assert.Equal(points, forms.Form1.TextBox1.Text)
                 Assert.True(forms.Facile.Visible)
             End Sub)
