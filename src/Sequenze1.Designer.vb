@@ -76,7 +76,7 @@ Partial Class Sequenze1
         Me.Label3.Name = "Label3"
         Me.Label3.Size = New System.Drawing.Size(53, 13)
         Me.Label3.TabIndex = 3
-        Me.Label3.Text = "1° Parola:"
+        Me.Label3.Text = "2° Parola:"
         '
         'Label4
         '
@@ -85,7 +85,7 @@ Partial Class Sequenze1
         Me.Label4.Name = "Label4"
         Me.Label4.Size = New System.Drawing.Size(53, 13)
         Me.Label4.TabIndex = 4
-        Me.Label4.Text = "1° Parola:"
+        Me.Label4.Text = "3° Parola:"
         '
         'Label5
         '
@@ -94,7 +94,7 @@ Partial Class Sequenze1
         Me.Label5.Name = "Label5"
         Me.Label5.Size = New System.Drawing.Size(53, 13)
         Me.Label5.TabIndex = 5
-        Me.Label5.Text = "1° Parola:"
+        Me.Label5.Text = "4° Parola:"
         '
         'Label6
         '
@@ -103,7 +103,7 @@ Partial Class Sequenze1
         Me.Label6.Name = "Label6"
         Me.Label6.Size = New System.Drawing.Size(53, 13)
         Me.Label6.TabIndex = 6
-        Me.Label6.Text = "1° Parola:"
+        Me.Label6.Text = "5° Parola:"
         '
         'TextBox1
         '
