@@ -31,9 +31,8 @@ Public Class Form1
         save.Filter = "GarvaTec SaveGame *.synetro|*.synetro"
         save.CheckPathExists = True
         save.Title = "Salva Sessione"
-        ' The dialog result is not checked. On cancel FileName stays empty, CreateText throws, and
-        ' the empty Catch skips the write, so no file is made.
-        save.ShowDialog(Me)
+        ' A cancelled dialog makes no file and shows nothing.
+        If save.ShowDialog(Me) <> DialogResult.OK Then Exit Sub
 
         Dim objWriter As StreamWriter
         Try
@@ -44,7 +43,7 @@ Public Class Form1
             objWriter.Flush()
             objWriter.Close()
         Catch ex As Exception
-
+            MessageBox.Show("Impossibile salvare la sessione: " & ex.Message)
         End Try
 
     End Sub
