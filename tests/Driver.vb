@@ -51,10 +51,10 @@ Friend Module Driver
     Function ChooseFile(ByVal path As String) As Action(Of Form)
         Return Sub(dialog)
                    If path Is Nothing Then
-                       CType(dialog.CancelButton, Button).PerformClick()
+                       dialog.CancelButton.PerformClick()
                    Else
                        dialog.ActiveControl.Text = path
-                       CType(dialog.AcceptButton, Button).PerformClick()
+                       dialog.AcceptButton.PerformClick()
                    End If
                End Sub
     End Function
